@@ -1,0 +1,18 @@
+Public Class Geograph
+
+  Public Board As System.Array
+
+  ''' <summary>
+  ''' The array's element type must accept a Double, or SetValue throws.
+  ''' </summary>
+  Public Sub Sett(ByVal value As Double, ByVal index1 As Integer, ByVal index2 As Integer)
+    Board.SetValue(value, index1, index2)
+  End Sub
+
+  Public Function Gett(ByVal index3 As Integer, ByVal index4 As Integer)
+    Dim Output As Double
+    Output = Board.GetValue(index3, index4)
+    Return Output
+  End Function
+
+End Class
