@@ -2,16 +2,16 @@ Public Class Model
 
   Public Board As System.Array
 
-  Public Sub Sett(ByVal value As Double, ByVal index1 As Integer, ByVal index2 As Integer)
-    Board.SetValue(value, index1, index2)
+  Public Sub Sett(ByVal value As Double, ByVal row As Integer, ByVal column As Integer)
+    Board.SetValue(value, row, column)
   End Sub
 
   ''' <summary>
   ''' Out-of-range or wrong-rank indexes throw from GetValue instead of returning zero.
   ''' </summary>
-  Public Function Gett(ByVal index3 As Integer, ByVal index4 As Integer)
+  Public Function Gett(ByVal row As Integer, ByVal column As Integer)
     Dim Output As Double
-    Output = Board.GetValue(index3, index4)
+    Output = Board.GetValue(row, column)
     Return Output
   End Function
 
