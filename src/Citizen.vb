@@ -13,12 +13,12 @@ Public Class Citizen
   End Function
 
   Public Sub Prefer(ByVal PValue As Double, ByVal row As Integer, ByVal column As Integer)
-    Dim POutput As Double
-    POutput = Board.GetValue(row, column)
+    Dim StoredValue As Double
+    StoredValue = Board.GetValue(row, column)
 
     Dim TimeCost As Double
     ' Example: PValue 2 and stored value 4 give 2^2 = 4, doubled to 8.
-    TimeCost = PValue ^ (POutput / PValue)
+    TimeCost = PValue ^ (StoredValue / PValue)
     TimeCost *= 2
 
     ' The second dimension must reach column + 2, or SetValue throws.
